@@ -1,0 +1,6 @@
+Partial Public Class Form1
+    Inherits Form
+
+#Region "Designer"
+#End Region
+End Class
