@@ -16,8 +16,9 @@ Partial Public Class Form1
             For comp As Integer = 0 To comports.Length - 1
                 ' One-digit port numbers get a space ("COM3" becomes "COM 3") so the string sort
                 ' puts them ahead of two-digit ones. Example: COM10, COM3, COM4 are listed as
-                ' COM3, COM4, COM10.
-                If CInt(comports(comp).Substring(3)) < 10 Then
+                ' COM3, COM4, COM10. Names that do not start with "COM" (such as /dev/ttyUSB0)
+                ' are sorted and listed as they are.
+                If comports(comp).StartsWith("COM") AndAlso CInt(comports(comp).Substring(3)) < 10 Then
                     comports(comp) = "COM " + comports(comp).Substring(3)
                 End If
             Next
@@ -26,8 +27,8 @@ Partial Public Class Form1
             Array.Sort(comports)
 
             For comp As Integer = 0 To comports.Length - 1
-                ' Trim removes the padding space so the entries are valid port names again.
-                comports(comp) = "COM" + comports(comp).Substring(3).Trim()
+                ' Trim removes the padding space so the COM entries are valid port names again.
+                If comports(comp).StartsWith("COM") Then comports(comp) = "COM" + comports(comp).Substring(3).Trim()
             Next
         End If
 
