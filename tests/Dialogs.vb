@@ -1,10 +1,11 @@
-Imports System.Threading
-
 ''' <summary>Answers the modal dialog that an action opens, as a user would, by pressing a button.</summary>
 Public Module Dialogs
 
-    ''' <summary>Runs the action and presses the button named answer in the first modal dialog; returns that dialog's caption.</summary>
-    Public Function Answering(answer As String, action As Action) As String
+    ''' <summary>
+    ''' Runs the action and presses the button named answer in the first modal dialog, after typing
+    ''' the file name into a file dialog's name box if one is given; returns the dialog's caption.
+    ''' </summary>
+    Public Function Answering(answer As String, action As Action, Optional fileName As String = Nothing) As String
         Dim caption As String = Nothing
         Dim watch As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler watch.Tick,
@@ -14,6 +15,7 @@ Public Module Dialogs
                     If button IsNot Nothing Then
                         watch.Stop()
                         caption = dialog.Text
+                        If fileName IsNot Nothing Then Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                         button.PerformClick()
                     End If
                 Next
