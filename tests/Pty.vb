@@ -32,6 +32,7 @@ Public NotInheritable Class Pty
     End Function
 
     Private ReadOnly master As Integer
+    Private ReadOnly pending As New StringBuilder
     Public ReadOnly Link As String
 
     Public Sub New(link As String)
@@ -44,16 +45,22 @@ Public NotInheritable Class Pty
         symlink(Marshal.PtrToStringAnsi(ptsname(master)), link)
     End Sub
 
-    ''' <summary>All the program has written until the text expected is in it, or two seconds pass.</summary>
+    ''' <summary>
+    ''' What the program has written, up to the end of the text expected, or all of it when that
+    ''' does not come within two seconds; what follows is kept for the next call.
+    ''' </summary>
     Public Function Received(expected As String) As String
-        Dim text As New StringBuilder
         Dim buffer(255) As Byte
         Dim deadline As DateTime = DateTime.Now.AddSeconds(2)
-        While Not text.ToString().Contains(expected) AndAlso DateTime.Now < deadline
+        While Not pending.ToString().Contains(expected) AndAlso DateTime.Now < deadline
             Dim n As Integer = read(master, buffer, New IntPtr(buffer.Length)).ToInt32()
-            If n > 0 Then text.Append(Encoding.ASCII.GetString(buffer, 0, n)) Else Thread.Sleep(20)
+            If n > 0 Then pending.Append(Encoding.ASCII.GetString(buffer, 0, n)) Else Thread.Sleep(20)
         End While
-        Return text.ToString()
+        Dim text As String = pending.ToString()
+        Dim found As Integer = text.IndexOf(expected)
+        Dim upTo As Integer = If(found < 0, text.Length, found + expected.Length)
+        pending.Remove(0, upTo)
+        Return text.Substring(0, upTo)
     End Function
 
     ''' <summary>Sends one frame and raises DataReceived on the program's port once it is all there.</summary>

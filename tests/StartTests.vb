@@ -5,7 +5,7 @@ Imports C1_Config_3._10
 Public Class StartTests
 
     ' Job 1: a language button retitles Start and is saved; Confirm opens Form1 in that language
-    ' and closes Start. Form1 reads the default Start instance, as in the program.
+    ' and closes Start; the next Start shows the choice. Form1 reads the default Start instance.
     <Fact>
     Public Sub ChoosingDeutschSavesItAndOpensForm1InGerman()
         Dim start As Start = Global.C1_Config_3._10.My.MyProject.Forms.Start
@@ -25,7 +25,13 @@ Public Class StartTests
         Assert.Equal("Trennen", main.CMDdisconnect.Text)
         Assert.False(start.Visible)
         main.Dispose()
-        start.RadioButton1.Checked = True
+
+        Using nextStart As New Start
+            nextStart.Show()
+            Assert.True(nextStart.RadioButton2.Checked)
+            Assert.Equal("Bestätigen und fortfahren", nextStart.CMDlanguage.Text)
+            nextStart.RadioButton1.Checked = True
+        End Using
     End Sub
 
 End Class
