@@ -4,7 +4,8 @@
 # program through the DataReceived launcher with the modem-line library preloaded, and stops the
 # transmitter when the program ends. The sample absorbance (AU) is read from $C1_SAMPLE, the
 # transmitter's stored settings are kept in $C1_STATE. The program runs in the home folder, where
-# Mono makes its data folder "C:\Cylenix_C1\" as a folder of that name.
+# Mono makes its data folder "C:\Cylenix_C1\" as a folder of that name. stubs/fonts.conf draws the forms'
+# Windows font with Liberation Sans.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 root="$PWD"
@@ -19,4 +20,4 @@ transmitter=$!
 trap 'kill $transmitter 2> /dev/null || true' EXIT
 sleep 1
 cd "$HOME"
-LD_PRELOAD="$root/stubs/libptymodem.so" mono "$root/stubs/Launcher/bin/Debug/net48/Launcher.exe" "$root/src/bin/Debug/net48/C1Config310.exe"
+FONTCONFIG_FILE="$root/stubs/fonts.conf" LD_PRELOAD="$root/stubs/libptymodem.so" mono "$root/stubs/Launcher/bin/Debug/net48/Launcher.exe" "$root/src/bin/Debug/net48/C1Config310.exe"
