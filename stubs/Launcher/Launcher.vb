@@ -11,6 +11,8 @@ Imports System.Windows.Forms
 Public Module Launcher
 
     Private poll As Timer
+    Private ReadOnly raise As MethodInfo = GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {GetType(SerialDataReceivedEventArgs)}, Nothing)
+    Private ReadOnly chars As Object = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Object() {SerialData.Chars}, Nothing)
 
     <STAThread>
     Public Function Main(args As String()) As Integer
@@ -30,8 +32,6 @@ Public Module Launcher
     End Sub
 
     Private Sub RaiseDataReceived(sender As Object, e As EventArgs)
-        Dim raise As MethodInfo = GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {GetType(SerialDataReceivedEventArgs)}, Nothing)
-        Dim chars As Object = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Object() {SerialData.Chars}, Nothing)
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
             For Each field As FieldInfo In form.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
                 Dim port As SerialPort = TryCast(field.GetValue(form), SerialPort)
