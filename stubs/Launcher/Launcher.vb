@@ -35,7 +35,11 @@ Public Module Launcher
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
             For Each field As FieldInfo In form.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
                 Dim port As SerialPort = TryCast(field.GetValue(form), SerialPort)
-                If port IsNot Nothing AndAlso port.IsOpen AndAlso port.BytesToRead > 0 Then raise.Invoke(port, New Object() {chars})
+                Try
+                    If port IsNot Nothing AndAlso port.IsOpen AndAlso port.BytesToRead > 0 Then raise.Invoke(port, New Object() {chars})
+                Catch ex As IO.IOException
+                    ' The device is gone (unplugged): as on Windows, the port raises nothing more.
+                End Try
             Next
         Next
     End Sub
