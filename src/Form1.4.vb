@@ -85,6 +85,9 @@ Partial Public Class Form1
             CMDdisconnect.Enabled = False
             CMDgetTransmitterSettings.Enabled = False
             CBXcomport.Enabled = True
+            CMDapplySettings.Enabled = False
+            Timer1.Enabled = False
+            Exit Sub
 
         End Try
         ' This pause blocks the UI thread for 1.5 s before the settings request is enabled.
@@ -127,37 +130,41 @@ Partial Public Class Form1
         CMDapplySettings.Enabled = False
         CBXcomport.Enabled = True
         SerialPort1.Close()
+        ReceivedFrame.Clear()
 
 
     End Sub
     ''' <summary>
-    ''' Parses the bytes received in one event as a single frame and updates the form from it.
+    ''' Parses the bytes received as a single frame, once the whole frame is there, and updates
+    ''' the form from it.
     ''' </summary>
     Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Try
+            ' This handler runs on a thread-pool thread; it hands itself to the form's own thread,
+            ' the only one that may touch the controls.
+            If InvokeRequired Then
+                BeginInvoke(New SerialDataReceivedEventHandler(AddressOf SerialPort1_DataReceived), sender, e)
+                Exit Sub
+            End If
             If SerialPort1.IsOpen Then
-                ' This handler runs on a thread-pool thread. Turning the check off lets it write
-                ' to controls without Invoke instead of throwing.
-                Control.CheckForIllegalCrossThreadCalls = False
 
 
                 Dim i As Integer
 
-                Dim Length As Integer = SerialPort1.BytesToRead
+                For i = 1 To SerialPort1.BytesToRead
+                    ReceivedFrame.Add(CByte(SerialPort1.ReadByte()))
+                Next
+                ' A frame may arrive in pieces. Byte 1 selects its type and so its length: 28 has
+                ' 6 bytes, 94 has 65, 35 has 12 and a measurement 14.
+                If ReceivedFrame.Count = 0 OrElse ReceivedFrame.Count < If(ReceivedFrame(0) = 28, 6, If(ReceivedFrame(0) = 94, 65, If(ReceivedFrame(0) = 35, 12, 14))) Then Exit Sub
+                Dim Length As Integer = ReceivedFrame.Count
                 ' Bytes are stored from index 1, so inByte(n) is the n-th byte received and index
-                ' 0 stays 0. Each event is parsed as one frame, and byte 1 selects its type.
+                ' 0 stays 0. All bytes waiting are parsed as one frame.
                 Dim inByte(Length + 1) As Byte
+                ReceivedFrame.CopyTo(inByte, 1)
+                ReceivedFrame.Clear()
 
-                ' A settings frame reads up to index 65 and so needs at least 64 bytes. A
-                ' measurement frame reads up to index 14 and needs at least 13. With fewer bytes,
-                ' the first index past the array throws, and the outer Catch ends the handler with
-                ' only the earlier fields applied.
                 If Length > 0 Then
-                    For i = 1 To Length
-
-                        inByte(i) = CByte(SerialPort1.ReadByte())
-
-                    Next
                     Dim Value As Decimal
                     Dim Temp3Value As Decimal
 

@@ -284,6 +284,8 @@ Partial Public Class Form1
     Dim TransmissionLowRef As Byte
 
     Dim NUD_SetErrorMeasAUText As String
+    ' The bytes of a frame that has arrived only in part, kept until the rest arrives.
+    Dim ReceivedFrame As New List(Of Byte)
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer

@@ -102,6 +102,7 @@ Public Class SerialLineTests
             Assert.False(form.SerialPort1.IsOpen)
             Assert.True(form.CMDConnect.Enabled)
             Assert.True(form.CBXcomport.Enabled)
+            Assert.False(form.CMDgetTransmitterSettings.Enabled Or form.CMDapplySettings.Enabled Or form.Timer1.Enabled)
         End Using
     End Sub
 
@@ -113,7 +114,10 @@ Public Class SerialLineTests
             Assert.Contains("30:1:126:", pty.Received("30:1:126:"))
             Assert.True(form.LBL_DataTransfer.Visible)
             pty.SendFrame(form.SerialPort1, {28, 1, 2, 3, 0, 126})
-            pty.SendFrame(form.SerialPort1, SettingsFrame())
+            ' A frame may arrive in pieces, each raising DataReceived.
+            pty.SendFrame(form.SerialPort1, SettingsFrame().Take(30).ToArray())
+            pty.SendFrame(form.SerialPort1, SettingsFrame().Skip(30).ToArray())
+            Assert.Equal("", form.LBLmeasuringResult1.Text)
 
             Assert.True(form.GroupBox3.Visible)
             Assert.False(form.LBL_DataTransfer.Visible)
@@ -165,6 +169,17 @@ Public Class SerialLineTests
             Assert.Equal("50", form.LBLmeasuringResult1.Text)
             Assert.Equal("Setpoint Relay:  Alarm off!", form.LBLalarmStatus.Text)
             Assert.Equal("System Fail, Transmission Low!", form.LBLsystemFail.Text)
+
+            ' On Windows DataReceived runs on a pool thread; the form is still written on its own.
+            Dim writtenOn As Integer
+            AddHandler form.LBLmeasuringResult1.TextChanged, Sub() writtenOn = Threading.Thread.CurrentThread.ManagedThreadId
+            Task.Run(Sub() pty.SendFrame(form.SerialPort1, MeasurementFrame(6000, 456, 3000, 3100))).Wait()
+            Dim deadline As DateTime = DateTime.Now.AddSeconds(2)
+            While form.LBLmeasuringResult1.Text <> "60" AndAlso DateTime.Now < deadline
+                Application.DoEvents()
+            End While
+            Assert.Equal("60", form.LBLmeasuringResult1.Text)
+            Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, writtenOn)
         End Using
     End Sub
 
