@@ -83,6 +83,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If
@@ -199,6 +200,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             MarkerUpdateConcentrations = 1
@@ -394,7 +396,7 @@ Partial Public Class Form1
                 SerialPort1.Write(test)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
-                Gain = NUDgain.Value / 1000
+                Gain = Gain / 1000
 
             Catch ex As Exception
             End Try
@@ -665,6 +667,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             Try
@@ -675,6 +678,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If
@@ -766,6 +770,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             Try
@@ -776,6 +781,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If

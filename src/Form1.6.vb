@@ -59,11 +59,11 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
 
-            ' A failure on either write is dropped silently, and the other write is still
-            ' attempted.
+            ' A failure on either write is shown, and the other write is still attempted.
             Try
                 Dim vorzeichen1, msg1 As String
 
@@ -74,6 +74,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -160,6 +161,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
 
@@ -173,6 +175,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -319,7 +322,7 @@ Partial Public Class Form1
             SaveFileDialog1.FilterIndex = 1
             SaveFileDialog1.FileName = ""
             ' The dialog result is not checked. A cancel leaves FileName empty, and the resulting
-            ' write exception is caught below, so no file is written.
+            ' write exception is caught below, so no file is written and the marker stays.
             SaveFileDialog1.ShowDialog()
 
             Dim Pfad As String
@@ -330,14 +333,13 @@ Partial Public Class Form1
 
             ' Write the entire content for the text file at once. 
             My.Computer.FileSystem.WriteAllText(files, TBXsettings.Text, False)
+            ' Set only once the file is written.
+            MarkerDataSafed = 1
 
         Catch ex As Exception
         End Try
 
         TBXsettings.Clear()
-
-        ' This is set after every attempt, whether or not a file was written.
-        MarkerDataSafed = 1
 
     End Sub
 
@@ -361,18 +363,11 @@ Partial Public Class Form1
                 If settingsStream IsNot Nothing Then
                     TBXsettings.Text = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
                 End If
-            Catch ex As Exception
-                MsgBox("Cannot read file from disk. Original error: " & ex.Message)
-            Finally
-                If settingsStream IsNot Nothing Then
-                    settingsStream.Close()
-                End If
                 ' Formula aktualsieren. 
                 MarkerUpdateConcentrations = 2
 
-                ' This parsing sits in Finally, so it also runs after a failed read. The text must
-                ' hold at least 47 colon-separated fields, or an index or conversion here throws
-                ' out of this handler.
+                ' The parsing runs only after a successful read. The text must hold at least 47
+                ' colon-separated fields, or an index or conversion here throws to the Catch below.
                 Dim tbxSetings As String = TBXsettings.Text
                 Dim separateValues() As String = Split(tbxSetings, ":")
                 NUDsetMaxRange.Value = CDec(separateValues(0))
@@ -474,6 +469,12 @@ Partial Public Class Form1
                 ' Reapplied after all the control updates above, so the lamp voltage from the file
                 ' is the value that remains.
                 NUDlampVoltage.Value = CDec(separateValues(9))
+            Catch ex As Exception
+                MsgBox("Cannot read file from disk. Original error: " & ex.Message)
+            Finally
+                If settingsStream IsNot Nothing Then
+                    settingsStream.Close()
+                End If
             End Try
 
             ' With the port closed, Write throws. The exception is caught and LBLmaxRangeAU keeps
@@ -534,6 +535,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 

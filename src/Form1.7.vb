@@ -30,8 +30,8 @@ Partial Public Class Form1
                 NUD_SetErrorMeasAU.Show()
             End If
 
-            ' Any write failure is swallowed, and DTR and RTS are then left unset. The form keeps
-            ' the new layout and no error reaches the operator.
+            ' Any write failure is shown to the operator, and DTR and RTS are then left unset. The
+            ' form keeps the new layout.
             Try
                 SettingsArray1 = {"29", ":", CStr(MeasuringMode), ":", "126", ":"}
                 s = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
@@ -42,7 +42,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If
@@ -97,7 +97,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If
@@ -286,7 +286,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             Try
@@ -298,7 +298,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
             ' Range goes back to the entered value after the send, undoing the ×10 from the
@@ -318,7 +318,6 @@ Partial Public Class Form1
             LBLmeasuringResult2AU.BackColor = Color.White
             LBLUnitDisplay.BackColor = Color.White
         End If
-        Range = Range / 10
 
     End Sub
 
@@ -576,8 +575,8 @@ Partial Public Class Form1
             zero = 1
 
             Try
-                ' Register 5 with 1 is the only zeroing command sent. Nothing here resets the
-                ' button colour or hides LBLzeroing.
+                ' Register 5 with 1 is the only zeroing command sent. Only a failed write resets the
+                ' button colour and hides LBLzeroing.
                 SettingsArray1 = {"5", ":", CStr(zero), ":", "126", ":"}
                 s = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
                 SerialPort1.Write(s)                                            ' send register to processor
@@ -586,8 +585,9 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
-
+                CMDsystemSet.BackColor = Color.Crimson
+                LBLzeroing.Hide()
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If

@@ -109,7 +109,7 @@ Partial Public Class Form1
             ' schicke Daten an Slave
             Try
                 ' The four value frames go first and frame 33 goes last. Any exception inside this
-                ' Try skips every frame after the one that threw.
+                ' Try skips every frame after the one that threw, and is shown.
                 SettingsArray1 = New String() {"34", ":", RefChannelZeroSignal, ":", "126", ":"}
                 transferdata = SettingsArray1(0) & SettingsArray1(1) & SettingsArray1(2) & SettingsArray1(3) & SettingsArray1(4) & SettingsArray1(5)
                 SerialPort1.Write(transferdata)
@@ -139,12 +139,12 @@ Partial Public Class Form1
                 SerialPort1.Write(transferdata)
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
+                ' Set once every frame is written. It lets the close handler send frame 38
+                ' without asking.
+                MarkerDataTransfered = 1
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-            ' Set whenever the port was open, even if a write above threw. It lets the close
-            ' handler send frame 38 without asking.
-            MarkerDataTransfered = 1
         End If
 
         If SerialPort1.IsOpen = False Then
@@ -672,7 +672,7 @@ Partial Public Class Form1
                     SerialPort1.DtrEnable = True
                     SerialPort1.RtsEnable = True
                 Catch ex As Exception
-
+                    MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End If
 
@@ -765,7 +765,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -811,7 +811,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 

@@ -33,12 +33,12 @@ Partial Public Class Form1
 
                 Dim ToSend1 = SettingsArray1(0) + SettingsArray1(1) + SettingsArray1(2) + SettingsArray1(3) + SettingsArray1(4) + SettingsArray1(5)
                 SerialPort1.Write(ToSend1)
-                ' These lines run only if Write did not throw. Any failure is swallowed without
-                ' retry, and the line flags stay as they were.
+                ' These lines run only if Write did not throw. Any failure is shown without retry,
+                ' and the line flags stay as they were.
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -85,7 +85,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -139,7 +139,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -182,7 +182,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-
+                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -202,7 +202,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Setpoint 1 is sent with code 24 in tenths, e.g. 2.5 is sent as 25. There is no open-port
     ''' check here. If the port is closed, Write throws, the exception is swallowed and nothing is
-    ''' sent.
+    ''' sent; the value is divided back either way.
     ''' </summary>
     Private Sub NUDconcentr1_ValueChanged(sender As Object, e As EventArgs) Handles NUDconcentr1.ValueChanged
         Try
@@ -214,8 +214,9 @@ Partial Public Class Form1
             SerialPort1.Write(ToSend1)
             SerialPort1.DtrEnable = True
             SerialPort1.RtsEnable = True
-            Concentration1 = Concentration1 / 10
         Catch ex As Exception
+        Finally
+            Concentration1 = Concentration1 / 10
         End Try
     End Sub
 
@@ -232,8 +233,9 @@ Partial Public Class Form1
             SerialPort1.Write(ToSend1)
             SerialPort1.DtrEnable = True
             SerialPort1.RtsEnable = True
-            Concentration2 = Concentration2 / 10
         Catch ex As Exception
+        Finally
+            Concentration2 = Concentration2 / 10
         End Try
     End Sub
 
@@ -251,9 +253,10 @@ Partial Public Class Form1
             SerialPort1.Write(ToSend1)
             SerialPort1.DtrEnable = True
             SerialPort1.RtsEnable = True
-            Concentration3 = Concentration3 / 10
 
         Catch ex As Exception
+        Finally
+            Concentration3 = Concentration3 / 10
         End Try
     End Sub
 
@@ -271,9 +274,10 @@ Partial Public Class Form1
             SerialPort1.Write(ToSend1)
             SerialPort1.DtrEnable = True
             SerialPort1.RtsEnable = True
-            Concentration4 = Concentration4 / 10
 
         Catch ex As Exception
+        Finally
+            Concentration4 = Concentration4 / 10
         End Try
     End Sub
 
@@ -295,8 +299,8 @@ Partial Public Class Form1
             Catch ex As Exception
 
             End Try
-            ErrorLevelAUMeas = ErrorLevelAUMeas / 10
         End If
+        ErrorLevelAUMeas = ErrorLevelAUMeas / 10
 
         If SerialPort1.IsOpen = False Then
             LBLmeasuringResult1.BackColor = Color.Red

@@ -26,6 +26,9 @@ Public Class BasicSettingsTests
             Assert.Contains("10:750:126:", pty.Received("10:750:126:"))
             form.NUDhysterese.Value = 3
             Assert.Contains("11:300:126:", pty.Received("11:300:126:"))
+
+            pty.Unplug()
+            Assert.Equal("Error", Answering("OK", Sub() Answering("OK", Sub() form.NUDsetRange.Value = 90)))
         End Using
     End Sub
 
@@ -61,6 +64,12 @@ Public Class BasicSettingsTests
             SerialLineTests.GetSettings(pty, form)
             form.CMDapplySettings.PerformClick()
             Assert.Contains("34:3000:126:35:3100:126:36:12:126:37:13:126:33:1:126:", pty.Received("33:1:126:"))
+        End Using
+        Using pty As New Pty(SerialLineTests.PortLink), form As Form1 = SerialLineTests.Connected(pty)
+            SerialLineTests.GetSettings(pty, form)
+            pty.Unplug()
+            Assert.Equal("Error", Answering("OK", Sub() form.CMDapplySettings.PerformClick()))
+            Assert.Equal(form.Text, Answering("No", Sub() form.Close()))
         End Using
     End Sub
 
@@ -108,6 +117,9 @@ Public Class BasicSettingsTests
             Assert.True(form.RDBcleaning.Checked)
             Assert.True(form.RDB_VisLamp.Checked)
             Assert.Equal("2.2", form.LBLmaxRangeAU.Text)
+
+            IO.File.WriteAllText(SettingsFile, "300:abc :12:")
+            Assert.NotNull(Answering("OK", Sub() Answering("Open", Sub() form.CMDreadFromFile.PerformClick(), SettingsFile)))
         End Using
     End Sub
 

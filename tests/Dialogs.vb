@@ -21,8 +21,11 @@ Public Module Dialogs
                 Next
             End Sub
         watch.Start()
-        action()
-        watch.Stop()
+        Try
+            action()
+        Finally
+            watch.Stop()
+        End Try
         Return caption
     End Function
 

@@ -49,6 +49,10 @@ Public Class ExpertTests
             Answering("Yes", Sub() form.CMDreadSample3.PerformClick())
             Assert.True(Sent(pty, "51:3:126:14:7000"))
             Assert.Equal({0.456D, 100D, 700D}, {form.NUDsample1.Value, form.NUDsample2.Value, form.NUDsample3.Value})
+
+            pty.Unplug()
+            Assert.Equal("Error", Answering("OK", Sub() Answering("Yes", Sub() form.CMDsystemSet.PerformClick())))
+            Assert.False(form.LBLzeroing.Visible)
         End Using
     End Sub
 
@@ -121,6 +125,10 @@ Public Class ExpertTests
             Assert.False(Sent(pty, "44:1:126:"))
             Answering("Yes", Sub() form.CMDeraseEEprom.PerformClick())
             Assert.True(Sent(pty, "44:1:126:"))
+
+            ' The new mode goes out from the button checked and the one cleared; each failure is told.
+            pty.Unplug()
+            Assert.Equal("Error", Answering("OK", Sub() Answering("OK", Sub() form.RDBdualWavelength.Checked = True)))
         End Using
     End Sub
 

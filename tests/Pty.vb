@@ -31,7 +31,7 @@ Public NotInheritable Class Pty
     <DllImport("libc")> Private Shared Function close(fd As Integer) As Integer
     End Function
 
-    Private ReadOnly master As Integer
+    Private master As Integer
     Private ReadOnly pending As New StringBuilder
     Public ReadOnly Link As String
 
@@ -72,6 +72,12 @@ Public NotInheritable Class Pty
         End While
         Dim args As Object = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Object() {SerialData.Chars}, Nothing)
         GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {GetType(SerialDataReceivedEventArgs)}, Nothing).Invoke(port, New Object() {args})
+    End Sub
+
+    ''' <summary>Closes the transmitter's end, as when the device is unplugged: the program's writes fail.</summary>
+    Public Sub Unplug()
+        close(master)
+        master = -1
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
