@@ -96,6 +96,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Tells the operator that a command did not reach the transmitter.
+    ''' </summary>
+    Private Sub ShowSendError(ex As Exception)
+        MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+
+    ''' <summary>
     ''' Sends the stop command, then closes the port and resets the controls to the unconnected
     ''' state.
     ''' </summary>

@@ -83,7 +83,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
         End If
@@ -200,7 +200,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
             MarkerUpdateConcentrations = 1
@@ -667,7 +667,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
             Try
@@ -678,7 +678,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
         End If
@@ -770,7 +770,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
             Try
@@ -781,7 +781,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
         End If

@@ -59,7 +59,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
 
@@ -74,7 +74,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
         End If
 
@@ -161,7 +161,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
 
@@ -175,7 +175,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
         End If
 
@@ -535,7 +535,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
         End If
 

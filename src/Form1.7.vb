@@ -42,7 +42,7 @@ Partial Public Class Form1
                 SerialPort1.RtsEnable = True
 
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
         End If
@@ -97,7 +97,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
         End If
@@ -286,7 +286,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
             Try
@@ -298,7 +298,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
             ' Range goes back to the entered value after the send, undoing the ×10 from the
@@ -587,7 +587,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 CMDsystemSet.BackColor = Color.Crimson
                 LBLzeroing.Hide()
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
 
         End If

@@ -143,7 +143,7 @@ Partial Public Class Form1
                 ' without asking.
                 MarkerDataTransfered = 1
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
         End If
 
@@ -672,7 +672,7 @@ Partial Public Class Form1
                     SerialPort1.DtrEnable = True
                     SerialPort1.RtsEnable = True
                 Catch ex As Exception
-                    MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ShowSendError(ex)
                 End Try
             End If
 
@@ -765,7 +765,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
         End If
 
@@ -811,7 +811,7 @@ Partial Public Class Form1
                 SerialPort1.DtrEnable = True
                 SerialPort1.RtsEnable = True
             Catch ex As Exception
-                MessageBox.Show("Can Not send data to transmitter! " + ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowSendError(ex)
             End Try
         End If
 
