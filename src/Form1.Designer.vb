@@ -1,6 +1,7 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+#Region "Designer"
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -2039,5 +2040,6 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
+#End Region
 
 End Class
