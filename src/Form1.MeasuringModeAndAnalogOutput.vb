@@ -321,7 +321,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CBXmeasureAU_CheckedChanged(sender As Object, e As EventArgs) Handles CHBXmeasureAU.CheckedChanged
+    Private Sub CHBXmeasureAU_CheckedChanged(sender As Object, e As EventArgs) Handles CHBXmeasureAU.CheckedChanged
 
         Dim s As String
 

@@ -281,7 +281,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub NUD_SetTransmLowMeas_ValueChanged(sender As Object, e As EventArgs) Handles NUD_SetErrorMeasAU.ValueChanged
+    Private Sub NUD_SetErrorMeasAU_ValueChanged(sender As Object, e As EventArgs) Handles NUD_SetErrorMeasAU.ValueChanged
 
         ' The value is scaled before the open check, e.g. 1.5 becomes 15 for command 53.
         ErrorLevelAUMeas = NUD_SetErrorMeasAU.Value * 10 'Reading entered value from the NumericUpDown

@@ -210,7 +210,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Sub X(sender As Object, e As KeyEventArgs) Handles TBXfactoryAccessCode.KeyDown
+    Sub TBXfactoryAccessCode_KeyDown(sender As Object, e As KeyEventArgs) Handles TBXfactoryAccessCode.KeyDown
 
         ' Passwort changes only on Return, but the checks below run on every key press against the
         ' last stored text. Passwort is cleared after a match, so a matched code is not re-applied

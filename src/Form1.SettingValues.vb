@@ -102,7 +102,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub NUDsetMaxRange_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDsetMaxRange.ValueChanged
+    Private Sub NUDsetMaxRange_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUDsetMaxRange.ValueChanged
 
         MarkerUpdateConcentrations = 3
 

@@ -95,9 +95,9 @@ Public Class Start
     ''' <summary>
     ''' Nothing is saved here; the radio handlers already wrote every change.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles CMDlanguage.Click
-        Dim Add As New Form1
-        Add.Show()
+    Private Sub CMDlanguage_Click(sender As Object, e As EventArgs) Handles CMDlanguage.Click
+        Dim MainWindow As New Form1
+        MainWindow.Show()
         Me.Close()
     End Sub
 End Class
