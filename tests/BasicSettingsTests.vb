@@ -1,12 +1,11 @@
 Imports System.Reflection
 Imports C1_Config_3._10
 
-''' <summary>Jobs 5 to 9: basic settings, apply, save and read a settings file, expert access.</summary>
+''' <summary>Basic settings, apply, save and read a settings file, expert access.</summary>
 Public Class BasicSettingsTests
 
     Private Shared ReadOnly SettingsFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "c1-settings-test.txt")
 
-    ' Job 5.
     <Fact>
     Public Sub EachBasicSettingIsSentWithItsCode()
         Using pty As New Pty(SerialLineTests.PortLink), form As Form1 = SerialLineTests.Connected(pty)
@@ -57,7 +56,6 @@ Public Class BasicSettingsTests
         End Using
     End Sub
 
-    ' Job 6.
     <Fact>
     Public Sub ApplySendsZeroAndDarkSignalsThenStore()
         Using pty As New Pty(SerialLineTests.PortLink), form As Form1 = SerialLineTests.Connected(pty)
@@ -73,7 +71,7 @@ Public Class BasicSettingsTests
         End Using
     End Sub
 
-    ' Job 7: the line holds the 47 fields in the file's order.
+    ' The line holds the 47 fields in the file's order.
     <Fact>
     Public Sub SaveWritesThe47FieldLine()
         Using pty As New Pty(SerialLineTests.PortLink), form As Form1 = SerialLineTests.Connected(pty)
@@ -91,7 +89,7 @@ Public Class BasicSettingsTests
         End Using
     End Sub
 
-    ' Job 8: each field of the line reaches its own control, and 32 carries the AU maximum.
+    ' Each field of the line reaches its own control, and 32 carries the AU maximum.
     <Fact>
     Public Sub ReadFromFileLoadsEveryControlAndSends32()
         IO.File.WriteAllText(SettingsFile, "300:abc :12:-1.5:1.1:33.3:0.75:90:95:111:-5:0.9:2900:2950:7:8:1:0:0:1:0:0:1:150:0:" &
@@ -123,7 +121,7 @@ Public Class BasicSettingsTests
         End Using
     End Sub
 
-    ' Job 9: 1212 shows Calibration, 101010 also Hardware Settings, by Return or by the button;
+    ' 1212 shows Calibration, 101010 also Hardware Settings, by Return or by the button;
     ' a wrong code shows nothing.
     <Fact>
     Public Sub AccessCodesRevealTheExpertMenus()

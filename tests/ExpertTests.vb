@@ -1,6 +1,6 @@
 Imports C1_Config_3._10
 
-''' <summary>Jobs 10 to 14: calibration, hardware settings and test, measuring screen, closing.</summary>
+''' <summary>Calibration, hardware settings and test, measuring screen, closing.</summary>
 Public Class ExpertTests
 
     Private Shared Function Sent(pty As Pty, command As String) As Boolean
@@ -16,7 +16,7 @@ Public Class ExpertTests
         Return form
     End Function
 
-    ' Job 10: zeroing after Yes only, the 35 frame, and the raw reading taken as samples 1 to 3.
+    ' Zeroing after Yes only, the 35 frame, and the raw reading taken as samples 1 to 3.
     <Fact>
     Public Sub CalibrationZeroesAndReadsSamples()
         Using pty As New Pty(SerialLineTests.PortLink), form As Form1 = Expert(pty)
@@ -56,7 +56,7 @@ Public Class ExpertTests
         End Using
     End Sub
 
-    ' Job 10: maximum range with its concentrations, a concentration, AU and transmission modes; in
+    ' Maximum range with its concentrations, a concentration, AU and transmission modes; in
     ' AU mode a 35 frame's maximum AU becomes the maximum range.
     <Fact>
     Public Sub CalibrationSendsRangeConcentrationsAndModes()
@@ -84,7 +84,6 @@ Public Class ExpertTests
         End Using
     End Sub
 
-    ' Job 11.
     <Fact>
     Public Sub HardwareSettingsReachTheTransmitter()
         Using pty As New Pty(SerialLineTests.PortLink), form As Form1 = Expert(pty)
@@ -132,7 +131,6 @@ Public Class ExpertTests
         End Using
     End Sub
 
-    ' Job 12.
     <Fact>
     Public Sub HardwareTestSetsOutputsAndReturnClearsThem()
         Using pty As New Pty(SerialLineTests.PortLink), form As Form1 = Expert(pty)
@@ -155,7 +153,6 @@ Public Class ExpertTests
         End Using
     End Sub
 
-    ' Job 13.
     <Fact>
     Public Sub MeasuringScreenShowsTheSettingsAndBasicSettingsReturns()
         Using pty As New Pty(SerialLineTests.PortLink), form As Form1 = SerialLineTests.Connected(pty)
@@ -175,7 +172,7 @@ Public Class ExpertTests
         End Using
     End Sub
 
-    ' Job 14: without saving or applying a Yes/No question, where No keeps the window; after
+    ' Without saving or applying a Yes/No question, where No keeps the window; after
     ' Apply or Save no question; every close sends 38.
     <Fact>
     Public Sub ClosingAsksUnlessSavedOrApplied()

@@ -1,6 +1,6 @@
 Imports C1_Config_3._10
 
-''' <summary>Jobs 2 to 4: the port, the settings frames and the measurement frames, through Form1.</summary>
+''' <summary>The port, the settings frames and the measurement frames, through Form1.</summary>
 Public Class SerialLineTests
 
     Public Const PortLink As String = "/dev/ttyUSB77"
@@ -61,7 +61,6 @@ Public Class SerialLineTests
         Return f
     End Function
 
-    ' Job 2.
     <Fact>
     Public Sub ConnectOpensTheChosenPortAndDisconnectSendsStop()
         Using pty As New Pty(PortLink)
@@ -106,7 +105,6 @@ Public Class SerialLineTests
         End Using
     End Sub
 
-    ' Job 3.
     <Fact>
     Public Sub GetSettingsFillsEveryFieldFromThe28And94Frames()
         Using pty As New Pty(PortLink), form As Form1 = Connected(pty)
@@ -149,7 +147,6 @@ Public Class SerialLineTests
         End Using
     End Sub
 
-    ' Job 4.
     <Fact>
     Public Sub MeasurementFramesShowValueSignalsAlarmAndSystemState()
         Using pty As New Pty(PortLink), form As Form1 = Connected(pty)

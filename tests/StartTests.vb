@@ -4,7 +4,7 @@ Imports C1_Config_3._10
 
 Public Class StartTests
 
-    ' Job 1: a language button retitles Start and is saved; Confirm opens Form1 in that language
+    ' A language button retitles Start and is saved; Confirm opens Form1 in that language
     ' and closes Start; the next Start shows the choice. Form1 reads the default Start instance.
     <Fact>
     Public Sub ChoosingDeutschSavesItAndOpensForm1InGerman()
